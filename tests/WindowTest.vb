@@ -6,7 +6,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Opens OptionsForm as the program does, with the settings kept below the test's own folder
-''' (Mono puts them in $XDG_DATA_HOME), starting each test from the defaults.
+''' (Mono puts them in $XDG_DATA_HOME), starting each test as a first start, with none saved.
 ''' </summary>
 Public MustInherit Class WindowTest
     Implements IDisposable
@@ -16,7 +16,8 @@ Public MustInherit Class WindowTest
 
     Protected Sub New()
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder)
-        Settings.Reset()
+        If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
+        Settings.Reload()
     End Sub
 
     Protected Sub Open()
