@@ -169,7 +169,7 @@ Public Class OptionsForm
 
             ' Errors are swallowed, so an empty or missing file plays nothing and shows no
             ' message.
-            sound.LoadAsync()
+            sound.Load()
             sound.Play()
         Catch ex As Exception
         End Try
