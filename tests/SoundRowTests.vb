@@ -53,7 +53,7 @@ Public Class SoundRowTests
         Window.rbtricvrte.Checked = True
         Click(Window.btnOpenStrikeDialog,
               Sub(dialog)
-                  Assert.Equal("data", dialog.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "DirComboBox").Text)
+                  Assert.Equal(IO.Path.GetFileName(Folder), dialog.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "DirComboBox").Text)
                   dialog.Controls.OfType(Of ComboBox)().Single(Function(box) box.Text = "tricvrte.wav").Text = Wav
                   dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
               End Sub)
