@@ -64,6 +64,7 @@ Public Class SoundRowTests
     Public Sub EditHandsStandInTheQuotedPathOrShowsMessage()
         Dim path As String = Environment.GetEnvironmentVariable("PATH")
         Dim standIn As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/bin/path"))
+        Dim log As String = IO.Path.Combine(Folder, "sndrec32.log")
         Dim message As String = Nothing
         Open()
         Window.rbcela.Checked = True
@@ -82,7 +83,7 @@ Public Class SoundRowTests
             Environment.SetEnvironmentVariable("TMPDIR", Nothing)
         End Try
         Assert.Equal("V této verzi Windows není funkce dostupná!", message)
-        Assert.True(Written(IO.Path.Combine(Folder, "sndrec32.log")))
-        Assert.Equal({"sndrec32 (stand-in): open " & Wav}, IO.File.ReadAllLines(IO.Path.Combine(Folder, "sndrec32.log")))
+        Assert.True(Written(log))
+        Assert.Equal({"sndrec32 (stand-in): open " & Wav}, IO.File.ReadAllLines(log))
     End Sub
 End Class
