@@ -273,7 +273,6 @@ Partial Class OptionsForm
         'rbcvrt
         '
         Me.rbcvrt.AutoSize = True
-        Me.rbcvrt.Checked = True
         Me.rbcvrt.Location = New System.Drawing.Point(13, 85)
         Me.rbcvrt.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.rbcvrt.Name = "rbcvrt"
