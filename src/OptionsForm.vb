@@ -176,8 +176,7 @@ Public Class OptionsForm
     End Sub
 
     ''' <summary>
-    ''' The result of ShowDialog is not checked. On cancel, the box gets the saved setting back,
-    ''' replacing any unsaved path typed into it.
+    ''' The chosen file goes into the selected row's box only on OK; on cancel the box keeps its text.
     ''' </summary>
     Private Sub btnOpenStrikeDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenStrikeDialog.Click
         Dim cielovyObalObr As New OpenFileDialog()
@@ -187,28 +186,23 @@ Public Class OptionsForm
 
             If rbTikot.Checked Then
                 cielovyObalObr.FileName = My.Settings.TickFile
-                cielovyObalObr.ShowDialog()
-                txtTick.Text = cielovyObalObr.FileName
+                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtTick.Text = cielovyObalObr.FileName
 
             ElseIf rbcvrt.Checked Then
                 cielovyObalObr.FileName = My.Settings.Strike1File
-                cielovyObalObr.ShowDialog()
-                txtstrike1.Text = cielovyObalObr.FileName
+                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike1.Text = cielovyObalObr.FileName
 
             ElseIf rbpul.Checked Then
                 cielovyObalObr.FileName = My.Settings.Strike2File
-                cielovyObalObr.ShowDialog()
-                txtstrike2.Text = cielovyObalObr.FileName
+                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike2.Text = cielovyObalObr.FileName
 
             ElseIf rbtricvrte.Checked Then
                 cielovyObalObr.FileName = My.Settings.Strike3File
-                cielovyObalObr.ShowDialog()
-                txtstrike3.Text = cielovyObalObr.FileName
+                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike3.Text = cielovyObalObr.FileName
 
             ElseIf rbcela.Checked Then
                 cielovyObalObr.FileName = My.Settings.strike4File
-                cielovyObalObr.ShowDialog()
-                txtstrike4.Text = cielovyObalObr.FileName
+                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike4.Text = cielovyObalObr.FileName
 
             End If
         Catch ex As Exception
