@@ -179,30 +179,30 @@ Public Class OptionsForm
     ''' The chosen file goes into the selected row's box only on OK; on cancel the box keeps its text.
     ''' </summary>
     Private Sub btnOpenStrikeDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenStrikeDialog.Click
-        Dim cielovyObalObr As New OpenFileDialog()
-        cielovyObalObr.InitialDirectory = My.Settings.soundDirectory
+        Dim openDialog As New OpenFileDialog()
+        openDialog.InitialDirectory = My.Settings.soundDirectory
         Try
-            cielovyObalObr.Filter = "wav|*.wav"
+            openDialog.Filter = "wav|*.wav"
 
             If rbTikot.Checked Then
-                cielovyObalObr.FileName = My.Settings.TickFile
-                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtTick.Text = cielovyObalObr.FileName
+                openDialog.FileName = My.Settings.TickFile
+                If openDialog.ShowDialog() = DialogResult.OK Then txtTick.Text = openDialog.FileName
 
             ElseIf rbcvrt.Checked Then
-                cielovyObalObr.FileName = My.Settings.Strike1File
-                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike1.Text = cielovyObalObr.FileName
+                openDialog.FileName = My.Settings.Strike1File
+                If openDialog.ShowDialog() = DialogResult.OK Then txtstrike1.Text = openDialog.FileName
 
             ElseIf rbpul.Checked Then
-                cielovyObalObr.FileName = My.Settings.Strike2File
-                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike2.Text = cielovyObalObr.FileName
+                openDialog.FileName = My.Settings.Strike2File
+                If openDialog.ShowDialog() = DialogResult.OK Then txtstrike2.Text = openDialog.FileName
 
             ElseIf rbtricvrte.Checked Then
-                cielovyObalObr.FileName = My.Settings.Strike3File
-                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike3.Text = cielovyObalObr.FileName
+                openDialog.FileName = My.Settings.Strike3File
+                If openDialog.ShowDialog() = DialogResult.OK Then txtstrike3.Text = openDialog.FileName
 
             ElseIf rbcela.Checked Then
-                cielovyObalObr.FileName = My.Settings.strike4File
-                If cielovyObalObr.ShowDialog() = DialogResult.OK Then txtstrike4.Text = cielovyObalObr.FileName
+                openDialog.FileName = My.Settings.strike4File
+                If openDialog.ShowDialog() = DialogResult.OK Then txtstrike4.Text = openDialog.FileName
 
             End If
         Catch ex As Exception
