@@ -27,7 +27,7 @@ Partial Class OptionsForm
         Me.txtSpeed = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.txtbRadius = New System.Windows.Forms.TextBox
-        Me.rssFeedLabel = New System.Windows.Forms.Label
+        Me.lblaRadius = New System.Windows.Forms.Label
         Me.txtaRadius = New System.Windows.Forms.TextBox
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.Label5 = New System.Windows.Forms.Label
@@ -83,7 +83,7 @@ Partial Class OptionsForm
         Me.hodiny.Controls.Add(Me.txtSpeed)
         Me.hodiny.Controls.Add(Me.Label4)
         Me.hodiny.Controls.Add(Me.txtbRadius)
-        Me.hodiny.Controls.Add(Me.rssFeedLabel)
+        Me.hodiny.Controls.Add(Me.lblaRadius)
         Me.hodiny.Controls.Add(Me.txtaRadius)
         Me.hodiny.Location = New System.Drawing.Point(16, 9)
         Me.hodiny.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -143,15 +143,15 @@ Partial Class OptionsForm
         Me.txtbRadius.Size = New System.Drawing.Size(36, 22)
         Me.txtbRadius.TabIndex = 2
         '
-        'rssFeedLabel
+        'lblaRadius
         '
-        Me.rssFeedLabel.AutoSize = True
-        Me.rssFeedLabel.Location = New System.Drawing.Point(9, 25)
-        Me.rssFeedLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.rssFeedLabel.Name = "rssFeedLabel"
-        Me.rssFeedLabel.Size = New System.Drawing.Size(208, 17)
-        Me.rssFeedLabel.TabIndex = 1
-        Me.rssFeedLabel.Text = "vodorovná poloosa hodin [pixlů]"
+        Me.lblaRadius.AutoSize = True
+        Me.lblaRadius.Location = New System.Drawing.Point(9, 25)
+        Me.lblaRadius.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lblaRadius.Name = "lblaRadius"
+        Me.lblaRadius.Size = New System.Drawing.Size(208, 17)
+        Me.lblaRadius.TabIndex = 1
+        Me.lblaRadius.Text = "vodorovná poloosa hodin [pixlů]"
         '
         'txtaRadius
         '
@@ -633,7 +633,7 @@ Partial Class OptionsForm
     End Sub
     Friend WithEvents hodiny As System.Windows.Forms.GroupBox
     Friend WithEvents txtaRadius As System.Windows.Forms.TextBox
-    Friend WithEvents rssFeedLabel As System.Windows.Forms.Label
+    Friend WithEvents lblaRadius As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents txtSecWidth As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
