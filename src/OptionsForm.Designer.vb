@@ -45,7 +45,7 @@ Partial Class OptionsForm
         Me.cbStrike = New System.Windows.Forms.ComboBox
         Me.btnOpenStrikeDialog = New System.Windows.Forms.Button
         Me.btnUpravitStrike = New System.Windows.Forms.Button
-        Me.btnPlayStrike1 = New System.Windows.Forms.Button
+        Me.btnPlayStrike = New System.Windows.Forms.Button
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.btnHourColour = New System.Windows.Forms.Button
         Me.txtHourWidth = New System.Windows.Forms.TextBox
@@ -180,7 +180,7 @@ Partial Class OptionsForm
         Me.GroupBox5.Controls.Add(Me.cbStrike)
         Me.GroupBox5.Controls.Add(Me.btnOpenStrikeDialog)
         Me.GroupBox5.Controls.Add(Me.btnUpravitStrike)
-        Me.GroupBox5.Controls.Add(Me.btnPlayStrike1)
+        Me.GroupBox5.Controls.Add(Me.btnPlayStrike)
         Me.GroupBox5.Location = New System.Drawing.Point(16, 356)
         Me.GroupBox5.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.GroupBox5.Name = "GroupBox5"
@@ -348,16 +348,16 @@ Partial Class OptionsForm
         Me.ToolTip1.SetToolTip(Me.btnUpravitStrike, "Otevřít označený soubor v programu 'Záznam zvuku', který umožňuje jednoduché úpra" & _
                 "vy (pouze windows XP).")
         '
-        'btnPlayStrike1
+        'btnPlayStrike
         '
-        Me.btnPlayStrike1.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.btnPlayStrike1.Location = New System.Drawing.Point(212, 209)
-        Me.btnPlayStrike1.Margin = New System.Windows.Forms.Padding(4, 4, 3, 4)
-        Me.btnPlayStrike1.Name = "btnPlayStrike1"
-        Me.btnPlayStrike1.Size = New System.Drawing.Size(48, 28)
-        Me.btnPlayStrike1.TabIndex = 0
-        Me.btnPlayStrike1.Text = "Test"
-        Me.ToolTip1.SetToolTip(Me.btnPlayStrike1, "Test označeného zvuku.")
+        Me.btnPlayStrike.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.btnPlayStrike.Location = New System.Drawing.Point(212, 209)
+        Me.btnPlayStrike.Margin = New System.Windows.Forms.Padding(4, 4, 3, 4)
+        Me.btnPlayStrike.Name = "btnPlayStrike"
+        Me.btnPlayStrike.Size = New System.Drawing.Size(48, 28)
+        Me.btnPlayStrike.TabIndex = 0
+        Me.btnPlayStrike.Text = "Test"
+        Me.ToolTip1.SetToolTip(Me.btnPlayStrike, "Test označeného zvuku.")
         '
         'GroupBox3
         '
@@ -660,7 +660,7 @@ Partial Class OptionsForm
     Friend WithEvents btnMinColour As System.Windows.Forms.Button
     Friend WithEvents btnPointsColor As System.Windows.Forms.Button
     Friend WithEvents btnDefault As System.Windows.Forms.Button
-    Friend WithEvents btnPlayStrike1 As System.Windows.Forms.Button
+    Friend WithEvents btnPlayStrike As System.Windows.Forms.Button
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents btnOpenStrikeDialog As System.Windows.Forms.Button
     Friend WithEvents btnUpravitStrike As System.Windows.Forms.Button

@@ -142,7 +142,7 @@ Public Class OptionsForm
     End Sub
 
     Dim sound As System.Media.SoundPlayer
-    Private Sub btnPlayStrike_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlayStrike1.Click
+    Private Sub btnPlayStrike_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlayStrike.Click
 
         Try
 

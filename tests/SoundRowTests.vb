@@ -39,10 +39,10 @@ Public Class SoundRowTests
         Open()
         Window.rbpul.Checked = True
         Window.txtstrike2.Text = IO.Path.Combine(Folder, "chybí.wav")
-        Assert.Null(Click(Window.btnPlayStrike1, Sub(box) box.Close()))
+        Assert.Null(Click(Window.btnPlayStrike, Sub(box) box.Close()))
         Assert.False(IO.File.Exists(played))
         Window.txtstrike2.Text = Wav
-        Window.btnPlayStrike1.PerformClick()
+        Window.btnPlayStrike.PerformClick()
         Assert.True(Written(played))
     End Sub
 
