@@ -64,8 +64,7 @@ Public Class OptionsForm
 
         ' The sound folder is taken from the tick file's directory. An empty tick path makes
         ' FileInfo throw, so Save is skipped and OK reports the error.
-        Dim tickInfo As System.IO.FileInfo = New System.IO.FileInfo(My.Settings.TickFile)
-        My.Settings.soundDirectory = tickInfo.Directory.FullName
+        My.Settings.soundDirectory = New System.IO.FileInfo(My.Settings.TickFile).Directory.FullName
         My.Settings.Save()
     End Sub
 
